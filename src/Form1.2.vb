@@ -3,7 +3,26 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Public Function ConvertirAfraccionMolar()
-
+        Dim filas As Integer
+        filas = DataGridView1.Rows.Count
+        Dim i As Integer
+        Dim SumaMoles As Double
+        ' Mass percent to mole percent: x_i = 100 · (w_i / M_i) / Σ(w_j / M_j), with M from
+        ' valores(i, 7). Rows without a numeric, non-zero entry take no part.
+        For i = 0 To filas - 1
+            constantes.FraccionMolar(i) = 0
+            If IsNumeric(DataGridView1.Rows(i).Cells(2).Value) Then
+                If DataGridView1.Rows(i).Cells(2).Value <> 0 Then
+                    constantes.FraccionMolar(i) = DataGridView1.Rows(i).Cells(2).Value / valores(i, 7)
+                    SumaMoles = SumaMoles + constantes.FraccionMolar(i)
+                End If
+            End If
+        Next i
+        If SumaMoles <> 0 Then
+            For i = 0 To filas - 1
+                constantes.FraccionMolar(i) = (constantes.FraccionMolar(i) / SumaMoles) * 100
+            Next i
+        End If
     End Function
     Function sumaPorcentajes()
         Dim x As Integer, suma As Double

@@ -7,6 +7,9 @@ Partial Public Class Form1
     ''' index both Coefs and valores.
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ReDim nombres(26)
+        ReDim valores(26, 12)
+        ReDim molar(100)
         If Label126.Visible = True Then
         End If
 
@@ -446,6 +449,8 @@ Partial Public Class Form1
         If Label126.Visible = True Then
             ' When Label126 is visible, methane is prefilled with 90.
             DataGridView1.Rows(0).Cells(2).Value = 90
+            sumaPorcentajes()
+            ConvertirAconcentracionMolar()
         End If
 
     End Sub

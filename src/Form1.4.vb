@@ -655,6 +655,7 @@ Partial Public Class Form1
         End If
 
         sumaPorcentajes()
+        ConvertirAconcentracionMolar()
 
 
     End Sub

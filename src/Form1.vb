@@ -26,6 +26,7 @@ Partial Public Class Form1
     ''' selection, the initial state cannot be told apart from a real choice of the first item.
     ''' </summary>
     Public ComboSeleccionado As Integer
+    Public idioma As String
     Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
     Friend WithEvents Button10 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
