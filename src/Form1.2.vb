@@ -106,6 +106,8 @@ Partial Public Class Form1
                         ' the grid must match row i of valores.
                         DataGridView1.Rows(i).Cells(3).Value = Col3 / valores(i, 7)
                         Col4 = Col4 + DataGridView1.Rows(i).Cells(3).Value
+                    Else
+                        DataGridView1.Rows(i).Cells(3).Value = Nothing
                     End If
                 Next i
                 'col4
@@ -127,6 +129,8 @@ Partial Public Class Form1
                         ' are then normalised to 100 in the loop below.
                         DataGridView1.Rows(i).Cells(3).Value = Col3 / valores(i, 12)
                         Col4 = Col4 + DataGridView1.Rows(i).Cells(3).Value
+                    Else
+                        DataGridView1.Rows(i).Cells(3).Value = Nothing
                     End If
                 Next i
 

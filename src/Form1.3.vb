@@ -704,9 +704,9 @@ Partial Public Class Form1
         wobbesup_15_15_a.Text = Math.Round(((Poder_15_15_b) / (EspecificGravity_15 ^ 0.5)), 3)
         wobbesup_15_15_b.Text = Math.Round((Poder_15_15_b * 0.23884589662749595) / (EspecificGravity_15 ^ 0.5), 3)
         wobbesup_15_15_c.Text = Math.Round((Poder_15_15_b * 0.2777777777777778) / (EspecificGravity_15 ^ 0.5), 3)
-        wobbesup_15_0_a.Text = Math.Round(((Poder_20_20_c) / (EspecificGravity_15 ^ 0.5)), 3)
-        wobbesup_15_0_b.Text = Math.Round((Poder_20_20_c * 0.23884589662749595 / (EspecificGravity_15 ^ 0.5)), 3)
-        wobbesup_15_0_c.Text = Math.Round((Poder_20_20_c * 0.2777777777777778 / (EspecificGravity_15 ^ 0.5)), 3)
+        wobbesup_15_0_a.Text = Math.Round(((Poder_20_20_c) / (EspecificGravity_0 ^ 0.5)), 3)
+        wobbesup_15_0_b.Text = Math.Round((Poder_20_20_c * 0.23884589662749595 / (EspecificGravity_0 ^ 0.5)), 3)
+        wobbesup_15_0_c.Text = Math.Round((Poder_20_20_c * 0.2777777777777778 / (EspecificGravity_0 ^ 0.5)), 3)
         PMmedio.Text = Math.Round(sumDenominador, 3)
 
 

@@ -262,6 +262,7 @@ Partial Public Class Form1
         ' The cast assumes every editable column uses a TextBox editor; any other editing control
         ' throws here.
         Dim validar As TextBox = CType(e.Control, TextBox)
+        RemoveHandler validar.KeyPress, AddressOf validar_Keypress
         AddHandler validar.KeyPress, AddressOf validar_Keypress
     End Sub
 
@@ -293,7 +294,7 @@ Partial Public Class Form1
             End If
 
             ' Minus is not accepted here, so grid values cannot be typed negative.
-            If Char.IsNumber(caracter) Or caracter = ChrW(Keys.Back) Or caracter = sep Or caracter = separadordecimal And Not cajatexto.Text.Contains(separadordecimal) Then
+            If Char.IsNumber(caracter) Or caracter = ChrW(Keys.Back) Or (caracter = sep Or caracter = separadordecimal) And Not cajatexto.Text.Contains(separadordecimal) Then
 
                 e.Handled = False
             Else
@@ -576,9 +577,9 @@ Partial Public Class Form1
         wobbesup_15_15_c.Text = Math.Round((PCS_15_15 * 0.2777777777777778) / (densrel15) ^ 0.5, 3)
 
 
-        wobbesup_15_0_a.Text = Math.Round(PCS_15_0 / (densrel15) ^ 0.5, 3)
-        wobbesup_15_0_b.Text = Math.Round((PCS_15_0 * 0.23884589662749595) / (densrel15) ^ 0.5, 3)
-        wobbesup_15_0_c.Text = Math.Round((PCS_15_0 * 0.2777777777777778) / (densrel15) ^ 0.5, 3)
+        wobbesup_15_0_a.Text = Math.Round(PCS_15_0 / (densrel) ^ 0.5, 3)
+        wobbesup_15_0_b.Text = Math.Round((PCS_15_0 * 0.23884589662749595) / (densrel) ^ 0.5, 3)
+        wobbesup_15_0_c.Text = Math.Round((PCS_15_0 * 0.2777777777777778) / (densrel) ^ 0.5, 3)
 
         PMmedio.Text = Math.Round(PMmed, 3)
 

@@ -80,6 +80,28 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Sub APercentCellTakesOneDecimalSeparatorWhicheverKeyIsUsed()
+        Dim separator = Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
+        Dim otherKey = If(separator = ".", ","c, "."c)
+        Using f = Opened()
+            Dim press = Function(text As String)
+                            f.DataGridView1.CurrentCell = f.DataGridView1.Rows(Propane).Cells(2)
+                            f.DataGridView1.BeginEdit(True)
+                            f.DataGridView1.EditingControl.Text = text
+                            Dim key As New KeyPressEventArgs(otherKey)
+                            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1.EditingControl, {key})
+                            f.DataGridView1.CancelEdit()
+                            Return key
+                        End Function
+
+            Dim accepted = press("15")
+            Assert.False(accepted.Handled)
+            Assert.Equal(separator, CStr(accepted.KeyChar))
+            Assert.True(press("1" & separator & "5").Handled)
+        End Using
+    End Sub
+
+    <Fact>
     Sub NormalizeAndCalculateInMolPercentGivesMethanesValues()
         Using f = Opened()
             f.Button6.PerformClick()
@@ -129,6 +151,20 @@ Public Class Form1Tests
             f.ComboBox2.SelectedIndex = Mol
             Assert.Equal(94.737, Shown(f, Methane), 0.001)
             Assert.Equal(5.263, Shown(f, Ethane), 0.001)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData(Mass)>
+    <InlineData(Volume)>
+    Sub AComponentSetBackToZeroStaysZeroInTheOtherUnits(unit As Integer)
+        Using f = Opened()
+            f.ComboBox2.SelectedIndex = unit
+            Type(f, Ethane, "10")
+            Type(f, Ethane, "0")
+            f.ComboBox2.SelectedIndex = Mol
+            Assert.Equal(0.0, Shown(f, Ethane))
+            Assert.Equal(100.0, Shown(f, Methane))
         End Using
     End Sub
 
