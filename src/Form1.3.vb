@@ -484,45 +484,45 @@ Partial Public Class Form1
     ''' and Wobbe indices for each reference condition, plus the mean molar mass.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim Rho0, Rho15, Rho20 As Double
+        Dim VolMolar_0, VolMolar_15, VolMolar_20 As Double
         Dim Coefs(100), contenido() As Double
-        Dim Poder_0_0_a, Poder_15_15_b, Poder_20_20_c As Double
-        Dim sumNumerador_0_0_a, sumNumerador_15_15_b, sumNumerador_20_20_c, sumNumerador_frontera_d As Double
+        Dim PCS_0_0, PCS_15_15, PCS_15_0 As Double
+        Dim sumPCS_0_0, sumPCS_15_15, sumPCS_15_0, sumB_15 As Double
         Dim molarMixture As Double = 0
-        Dim sumNumerador_0_0_b, sumNumerador_15_15_a, sumNumerador_20_20_d, sumDenominador As Double
-        Dim sumNumerador_0_0_c, sumNumerador_15_15_c As Double
-        Dim PoderInf_0_0_a, PoderInf_15_15_a, PoderInf_15_0_a As Double
-        Dim Factor_a, Factor_b, Factor_c As Double
-        Dim EspecificGravity_0, EspecificGravity_15, EspecificGravity_20, Z_0, Z_15 As Double
+        Dim sumPCI_0_0, sumPCI_15_15, sumB_20, PMmed As Double
+        Dim sumPCI_15_0, sumB_0 As Double
+        Dim PCI_0_0, PCI_15_15, PCI_15_0 As Double
+        Dim Z_0, Z_15, Z_20 As Double
+        Dim EspecificGravity_0, EspecificGravity_15, EspecificGravity_20, SumaMoles_0, SumaMoles_15 As Double
         Dim filas, i As Integer
 
         ReDim contenido(100)
 
         'variables iniciados en 0
-        sumNumerador_0_0_a = 0
-        sumNumerador_15_15_b = 0
-        sumNumerador_20_20_c = 0
-        Poder_0_0_a = 0
-        Poder_15_15_b = 0
-        Poder_20_20_c = 0
-        sumNumerador_0_0_b = 0
-        sumNumerador_15_15_a = 0
-        sumNumerador_0_0_c = 0
-        PoderInf_0_0_a = 0
-        PoderInf_15_15_a = 0
-        PoderInf_15_0_a = 0
-        sumNumerador_15_15_c = 0
-        sumNumerador_frontera_d = 0
-        sumNumerador_20_20_d = 0
-        sumDenominador = 0
+        sumPCS_0_0 = 0
+        sumPCS_15_15 = 0
+        sumPCS_15_0 = 0
+        PCS_0_0 = 0
+        PCS_15_15 = 0
+        PCS_15_0 = 0
+        sumPCI_0_0 = 0
+        sumPCI_15_15 = 0
+        sumPCI_15_0 = 0
+        PCI_0_0 = 0
+        PCI_15_15 = 0
+        PCI_15_0 = 0
+        sumB_0 = 0
+        sumB_15 = 0
+        sumB_20 = 0
+        PMmed = 0
         EspecificGravity_0 = 0
         EspecificGravity_15 = 0
         EspecificGravity_20 = 0
-        Rho0 = 0
-        Rho15 = 0
-        Rho20 = 0
-        Z_0 = 0
-        Z_15 = 0
+        VolMolar_0 = 0
+        VolMolar_15 = 0
+        VolMolar_20 = 0
+        SumaMoles_0 = 0
+        SumaMoles_15 = 0
 
         ' The last grid row is never read. When the grid allows adding rows, that row is the empty
         ' entry row.
@@ -544,12 +544,13 @@ Partial Public Class Form1
         For i = 0 To filas - 1
             If Coefs(i) = 0 Then
             Else
-                ' Sums of x/Z for each component. Z_15 is the normaliser for volume-percent input.
-                Z_0 = Z_0 + ((Coefs(i)) / valores(i, 11)) 'obtener zo y zb
+                ' Sums of x/Z for each component. SumaMoles_15 is the normaliser for volume-percent
+                ' input.
+                SumaMoles_0 = SumaMoles_0 + ((Coefs(i)) / valores(i, 11)) 'obtener zo y zb
             End If
             If Coefs(i) = 0 Then
             Else
-                Z_15 = Z_15 + ((Coefs(i)) / valores(i, 12))
+                SumaMoles_15 = SumaMoles_15 + ((Coefs(i)) / valores(i, 12))
             End If
         Next
 
@@ -575,9 +576,9 @@ Partial Public Class Form1
                 Else
                     ' Volume percent to mole percent: x_i = 100 · (v_i / Zb_i) / Σ(v_j / Zb_j).
                     ' For 50 % methane and 50 % ethane: 50/0.998 = 50.10 and 50/0.9915 = 50.43, a
-                    ' total of 100.53, so methane becomes 49.84 %. Z_15 is only nonzero when some
-                    ' entry is nonzero, and only those entries reach this division.
-                    molar(i) = ((100 * (Coefs(i) / valores(i, 12))) / Z_15) 'pasalo a molar, pero solo si hay valores > 0
+                    ' total of 100.53, so methane becomes 49.84 %. SumaMoles_15 is only nonzero when
+                    ' some entry is nonzero, and only those entries reach this division.
+                    molar(i) = ((100 * (Coefs(i) / valores(i, 12))) / SumaMoles_15) 'pasalo a molar, pero solo si hay valores > 0
                 End If
             End If
         Next
@@ -592,21 +593,21 @@ Partial Public Class Form1
                     molarMixture += molar(i) 'sumatorio de todos los compuestos en porcentaje molar debe ser =100
                     ' Each calorific sum is a molar-weighted mean of the component values, with
                     ' the percentage divided by 100. Which column feeds which condition is fixed
-                    ' by these lines and by the matching divisions by Factor_a or Factor_b below.
-                    sumNumerador_0_0_a += ((molar(i)) * valores(i, 2)) / 100 '0,0 GCV real ; (molar(n))/100 = valores fraccion molar(n)
-                    sumNumerador_15_15_b += ((molar(i)) * valores(i, 1)) / 100 ' 15,15 GCV base
-                    sumNumerador_20_20_c += ((molar(i)) * valores(i, 3)) / 100 '20,20 GCV ideal
-                    sumNumerador_0_0_b += ((molar(i)) * valores(i, 9)) / 100 '0,0 NCV real
-                    sumNumerador_15_15_a += ((molar(i)) * valores(i, 8)) / 100 ' 15,15 NCV base
-                    sumNumerador_0_0_c += ((molar(i)) * valores(i, 10)) / 100 ' NCV ideal
+                    ' by these lines and by the matching divisions by Z_0 or Z_15 below.
+                    sumPCS_0_0 += ((molar(i)) * valores(i, 2)) / 100 '0,0 GCV real ; (molar(n))/100 = valores fraccion molar(n)
+                    sumPCS_15_15 += ((molar(i)) * valores(i, 1)) / 100 ' 15,15 GCV base
+                    sumPCS_15_0 += ((molar(i)) * valores(i, 3)) / 100 '15,0 GCV ideal
+                    sumPCI_0_0 += ((molar(i)) * valores(i, 9)) / 100 '0,0 NCV real
+                    sumPCI_15_15 += ((molar(i)) * valores(i, 8)) / 100 ' 15,15 NCV base
+                    sumPCI_15_0 += ((molar(i)) * valores(i, 10)) / 100 ' NCV ideal
                     ' Unlike the calorific sums, these three stay in percent, and the /100 is
                     ' applied inside the Z formula.
-                    sumNumerador_15_15_c += ((molar(i)) * valores(i, 4))
-                    sumNumerador_frontera_d += ((molar(i)) * valores(i, 5))
-                    sumNumerador_20_20_d += ((molar(i)) * valores(i, 6))
+                    sumB_0 += ((molar(i)) * valores(i, 4))
+                    sumB_15 += ((molar(i)) * valores(i, 5))
+                    sumB_20 += ((molar(i)) * valores(i, 6))
                     ' This is the mixture molar mass in g/mol when the included percentages add up
                     ' to 100. It feeds relative density, real density and PMmedio.
-                    sumDenominador += ((molar(i)) * valores(i, 7)) / 100
+                    PMmed += ((molar(i)) * valores(i, 7)) / 100
                 Else
                     If Not (Coefs(i) = 0) Then
 
@@ -619,95 +620,95 @@ Partial Public Class Form1
         Next
 
         'factor de compresibilidad: Z = 1 - (suma de x(i) * raiz(b(i)))^2
-        Factor_a = (1 - ((sumNumerador_15_15_c / 100) ^ 2))
+        Z_0 = (1 - ((sumB_0 / 100) ^ 2))
         ' The sums are in percent, so dividing by 100 gives Σ x·b with mole fractions. For pure
         ' methane: 100 × 0.0447 / 100 = 0.0447, squared 0.0019981, so Z = 0.9980, the same as that
         ' row's tabulated Zb. Column 4 feeds the 0 °C factor, column 5 the 15 °C one and column 6
         ' the 20 °C one.
-        Factor_b = (1 - ((sumNumerador_frontera_d / 100) ^ 2))
-        Factor_c = (1 - ((sumNumerador_20_20_d / 100) ^ 2))
+        Z_15 = (1 - ((sumB_15 / 100) ^ 2))
+        Z_20 = (1 - ((sumB_20 / 100) ^ 2))
         ' With no valid component every sum stays 0. Z then shows 1 and the densities show 0, and
         ' the Wobbe lines compute 0/0, which is NaN for Double.
-        z0.Text = Math.Round(Factor_a, 4)
-        z15.Text = Math.Round(Factor_b, 4)
-        z20.Text = Math.Round(Factor_c, 4)
+        z0.Text = Math.Round(Z_0, 4)
+        z15.Text = Math.Round(Z_15, 4)
+        z20.Text = Math.Round(Z_20, 4)
         ' Relative density = Z_air × M_mix / (28.9626 × Z_mix), with the air factor set per
         ' reference temperature. For pure methane at 15 °C: 0.99958 × 16.043 / (28.9626 × 0.998) =
         ' 0.5548.
-        EspecificGravity_0 = (0.99941 * sumDenominador) / (28.9626 * Factor_a)
-        EspecificGravity_15 = (0.99958 * sumDenominador) / (28.9626 * Factor_b)
-        EspecificGravity_20 = (0.99963 * sumDenominador) / (28.9626 * Factor_c)
+        EspecificGravity_0 = (0.99941 * PMmed) / (28.9626 * Z_0)
+        EspecificGravity_15 = (0.99958 * PMmed) / (28.9626 * Z_15)
+        EspecificGravity_20 = (0.99963 * PMmed) / (28.9626 * Z_20)
         densidadrelativa_0.Text = Math.Round(EspecificGravity_0, 4)
         densidadrelativa_15.Text = Math.Round(EspecificGravity_15, 4)
         densidadrelativa_20.Text = Math.Round(EspecificGravity_20, 4)
 
-        'Rho0 = 1000*Z*Ru*T/P
-        Rho0 = (1000 * Factor_a * 8.31451 * 273.15 / 101325)
-        Rho15 = (1000 * Factor_b * 8.31451 * 288.15 / 101325)
-        Rho20 = (1000 * Factor_c * 8.31451 * 293.15 / 101325)
-        densidadreal_0.Text = Math.Round(sumDenominador / Rho0, 4)
-        densidadreal_15.Text = Math.Round(sumDenominador / Rho15, 4)
-        densidadreal_20.Text = Math.Round(sumDenominador / Rho20, 4)
+        'VolMolar_0 = 1000*Z*Ru*T/P
+        VolMolar_0 = (1000 * Z_0 * 8.31451 * 273.15 / 101325)
+        VolMolar_15 = (1000 * Z_15 * 8.31451 * 288.15 / 101325)
+        VolMolar_20 = (1000 * Z_20 * 8.31451 * 293.15 / 101325)
+        densidadreal_0.Text = Math.Round(PMmed / VolMolar_0, 4)
+        densidadreal_15.Text = Math.Round(PMmed / VolMolar_15, 4)
+        densidadreal_20.Text = Math.Round(PMmed / VolMolar_20, 4)
 
         'a = Cantidad de cada componente (CantidadComponente, molar/porcentaje de cada comp) * valor de GCV para esa componente
-        Poder_0_0_a = sumNumerador_0_0_a / Factor_a
+        PCS_0_0 = sumPCS_0_0 / Z_0
         ' Dividing the ideal-mixture sum by the mixture Z puts it on a real-gas basis. For pure
         ' methane at 15 °C: 37.706 / 0.9980 = 37.782.
-        Poder_15_15_b = sumNumerador_15_15_b / Factor_b
-        Poder_20_20_c = sumNumerador_20_20_c / Factor_a
-        PoderInf_0_0_a = sumNumerador_0_0_b / Factor_a
-        PoderInf_15_15_a = sumNumerador_15_15_a / Factor_b
-        PoderInf_15_0_a = sumNumerador_0_0_c / Factor_a
+        PCS_15_15 = sumPCS_15_15 / Z_15
+        PCS_15_0 = sumPCS_15_0 / Z_0
+        PCI_0_0 = sumPCI_0_0 / Z_0
+        PCI_15_15 = sumPCI_15_15 / Z_15
+        PCI_15_0 = sumPCI_15_0 / Z_0
 
-        PoderCalSup_0_0_a.Text = Math.Round(Poder_0_0_a, 3)
+        PoderCalSup_0_0_a.Text = Math.Round(PCS_0_0, 3)
         ' 0.23884589662749595 equals 1/4.1868 (MJ to Mcal), and 0.2777… equals 1/3.6 (MJ to kWh).
-        PoderCalSup_0_0_b.Text = Math.Round(Poder_0_0_a * 0.23884589662749595, 3)
+        PoderCalSup_0_0_b.Text = Math.Round(PCS_0_0 * 0.23884589662749595, 3)
 
-        PoderCalSup_0_0_c.Text = Math.Round(Poder_0_0_a * 0.2777777777777778, 3)
+        PoderCalSup_0_0_c.Text = Math.Round(PCS_0_0 * 0.2777777777777778, 3)
 
         ' Rounding happens before the ×1000, so this value moves in steps of 1. For pure methane
         ' at 0 °C: 39.84 / 0.9976 = 39.936 → 9.539 → 9539.
-        PoderCalSup_0_0_d.Text = Math.Round(Poder_0_0_a * 0.23884589662749595, 3) * 1000
+        PoderCalSup_0_0_d.Text = Math.Round(PCS_0_0 * 0.23884589662749595, 3) * 1000
 
-        PoderCalSup_15_15_a.Text = Math.Round(Poder_15_15_b, 3)
-        PoderCalSup_15_15_b.Text = Math.Round(Poder_15_15_b * 0.23884589662749595, 3)
-        PoderCalSup_15_15_c.Text = Math.Round(Poder_15_15_b * 0.2777777777777778, 3)
-        PoderCalSup_15_15_d.Text = Math.Round(Poder_15_15_b * 0.23884589662749595, 3) * 1000
+        PoderCalSup_15_15_a.Text = Math.Round(PCS_15_15, 3)
+        PoderCalSup_15_15_b.Text = Math.Round(PCS_15_15 * 0.23884589662749595, 3)
+        PoderCalSup_15_15_c.Text = Math.Round(PCS_15_15 * 0.2777777777777778, 3)
+        PoderCalSup_15_15_d.Text = Math.Round(PCS_15_15 * 0.23884589662749595, 3) * 1000
 
-        PoderCalSup_15_0_a.Text = Math.Round(Poder_20_20_c, 3)
-        PoderCalSup_15_0_b.Text = Math.Round(Poder_20_20_c * 0.23884589662749595, 3)
-        PoderCalSup_15_0_c.Text = Math.Round(Poder_20_20_c * 0.2777777777777778, 3)
-        PoderCalSup_15_0_d.Text = Math.Round(Poder_20_20_c * 0.23884589662749595, 3) * 1000
+        PoderCalSup_15_0_a.Text = Math.Round(PCS_15_0, 3)
+        PoderCalSup_15_0_b.Text = Math.Round(PCS_15_0 * 0.23884589662749595, 3)
+        PoderCalSup_15_0_c.Text = Math.Round(PCS_15_0 * 0.2777777777777778, 3)
+        PoderCalSup_15_0_d.Text = Math.Round(PCS_15_0 * 0.23884589662749595, 3) * 1000
 
         '////////////////////PODER CALORIFICO INFERIOR//////////////////////////////
-        PoderCalInf_0_0_a.Text = Math.Round(PoderInf_0_0_a, 3)
-        PoderCalInf_0_0_b.Text = Math.Round((PoderInf_0_0_a * 0.23884589662749595), 3)
-        PoderCalInf_0_0_c.Text = Math.Round((PoderInf_0_0_a * 0.2777777777777778), 3)
-        PoderCalInf_0_0_d.Text = Math.Round((PoderInf_0_0_a * 0.23884589662749595), 3) * 1000
+        PoderCalInf_0_0_a.Text = Math.Round(PCI_0_0, 3)
+        PoderCalInf_0_0_b.Text = Math.Round((PCI_0_0 * 0.23884589662749595), 3)
+        PoderCalInf_0_0_c.Text = Math.Round((PCI_0_0 * 0.2777777777777778), 3)
+        PoderCalInf_0_0_d.Text = Math.Round((PCI_0_0 * 0.23884589662749595), 3) * 1000
 
-        PoderCalInf_15_15_a.Text = Math.Round(PoderInf_15_15_a, 3)
-        PoderCalInf_15_15_b.Text = Math.Round((PoderInf_15_15_a * 0.23884589662749595), 3)
-        PoderCalInf_15_15_c.Text = Math.Round((PoderInf_15_15_a * 0.2777777777777778), 3)
-        PoderCalInf_15_15_d.Text = Math.Round((PoderInf_15_15_a * 0.23884589662749595), 3) * 1000
+        PoderCalInf_15_15_a.Text = Math.Round(PCI_15_15, 3)
+        PoderCalInf_15_15_b.Text = Math.Round((PCI_15_15 * 0.23884589662749595), 3)
+        PoderCalInf_15_15_c.Text = Math.Round((PCI_15_15 * 0.2777777777777778), 3)
+        PoderCalInf_15_15_d.Text = Math.Round((PCI_15_15 * 0.23884589662749595), 3) * 1000
 
-        PoderCalInf_15_0_a.Text = Math.Round(PoderInf_15_0_a, 3)
-        PoderCalInf_15_0_b.Text = Math.Round((PoderInf_15_0_a * 0.23884589662749595), 3)
-        PoderCalInf_15_0_c.Text = Math.Round((PoderInf_15_0_a * 0.2777777777777778), 3)
-        PoderCalInf_15_0_d.Text = Math.Round((PoderInf_15_0_a * 0.23884589662749595), 3) * 1000
+        PoderCalInf_15_0_a.Text = Math.Round(PCI_15_0, 3)
+        PoderCalInf_15_0_b.Text = Math.Round((PCI_15_0 * 0.23884589662749595), 3)
+        PoderCalInf_15_0_c.Text = Math.Round((PCI_15_0 * 0.2777777777777778), 3)
+        PoderCalInf_15_0_d.Text = Math.Round((PCI_15_0 * 0.23884589662749595), 3) * 1000
 
         '/////////////////WOBBES SUPERIOR///////////////////////
-        wobbesup_0_0_a.Text = Math.Round(((Poder_0_0_a / (EspecificGravity_0 ^ 0.5))), 3)
-        wobbesup_0_0_b.Text = Math.Round((Poder_0_0_a * 0.23884589662749595) / (EspecificGravity_0 ^ 0.5), 3)
-        wobbesup_0_0_c.Text = Math.Round((Poder_0_0_a * 0.2777777777777778) / (EspecificGravity_0 ^ 0.5), 3)
+        wobbesup_0_0_a.Text = Math.Round(((PCS_0_0 / (EspecificGravity_0 ^ 0.5))), 3)
+        wobbesup_0_0_b.Text = Math.Round((PCS_0_0 * 0.23884589662749595) / (EspecificGravity_0 ^ 0.5), 3)
+        wobbesup_0_0_c.Text = Math.Round((PCS_0_0 * 0.2777777777777778) / (EspecificGravity_0 ^ 0.5), 3)
         ' Wobbe index = calorific value / √(relative density). For pure methane at 15 °C: 37.782 /
         ' √0.5548 = 37.782 / 0.74485 = 50.72.
-        wobbesup_15_15_a.Text = Math.Round(((Poder_15_15_b) / (EspecificGravity_15 ^ 0.5)), 3)
-        wobbesup_15_15_b.Text = Math.Round((Poder_15_15_b * 0.23884589662749595) / (EspecificGravity_15 ^ 0.5), 3)
-        wobbesup_15_15_c.Text = Math.Round((Poder_15_15_b * 0.2777777777777778) / (EspecificGravity_15 ^ 0.5), 3)
-        wobbesup_15_0_a.Text = Math.Round(((Poder_20_20_c) / (EspecificGravity_0 ^ 0.5)), 3)
-        wobbesup_15_0_b.Text = Math.Round((Poder_20_20_c * 0.23884589662749595 / (EspecificGravity_0 ^ 0.5)), 3)
-        wobbesup_15_0_c.Text = Math.Round((Poder_20_20_c * 0.2777777777777778 / (EspecificGravity_0 ^ 0.5)), 3)
-        PMmedio.Text = Math.Round(sumDenominador, 3)
+        wobbesup_15_15_a.Text = Math.Round(((PCS_15_15) / (EspecificGravity_15 ^ 0.5)), 3)
+        wobbesup_15_15_b.Text = Math.Round((PCS_15_15 * 0.23884589662749595) / (EspecificGravity_15 ^ 0.5), 3)
+        wobbesup_15_15_c.Text = Math.Round((PCS_15_15 * 0.2777777777777778) / (EspecificGravity_15 ^ 0.5), 3)
+        wobbesup_15_0_a.Text = Math.Round(((PCS_15_0) / (EspecificGravity_0 ^ 0.5)), 3)
+        wobbesup_15_0_b.Text = Math.Round((PCS_15_0 * 0.23884589662749595 / (EspecificGravity_0 ^ 0.5)), 3)
+        wobbesup_15_0_c.Text = Math.Round((PCS_15_0 * 0.2777777777777778 / (EspecificGravity_0 ^ 0.5)), 3)
+        PMmedio.Text = Math.Round(PMmed, 3)
 
 
     End Sub

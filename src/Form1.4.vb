@@ -408,31 +408,31 @@ Partial Public Class Form1
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         Dim V_componentes(100) As Double
         Dim V_compmol(100) As Double
-        Dim nind As Double = 0.0F
-        Dim PoderCalSup00 As Double = 0.0F
-        Dim ZctSup As Double = 0.0F
-        Dim PoderCalSup As Double = 0.0F
-        Dim PoderCalInf As Double = 0.0F
-        Dim PoderCalSup15 As Double = 0.0F
-        Dim PoderCalInf15 As Double = 0.0F
-        Dim PoderCalSup0 As Double = 0.0F
+        Dim molarMixture As Double = 0.0F
+        Dim sumPCS_0_0 As Double = 0.0F
+        Dim SumaMoles_0 As Double = 0.0F
+        Dim sumPCS_15_15 As Double = 0.0F
+        Dim sumPCS_15_0 As Double = 0.0F
+        Dim sumPCI_0_0 As Double = 0.0F
+        Dim sumPCI_15_15 As Double = 0.0F
+        Dim sumPCI_15_0 As Double = 0.0F
         Dim PCS_0_0 As Double = 0.0F
         Dim PCS_15_15 As Double = 0.0F
         Dim PCS_15_0 As Double = 0.0F
         Dim PCI_0_0 As Double = 0.0F
         Dim PCI_15_15 As Double = 0.0F
         Dim PCI_15_0 As Double = 0.0F
-        Dim PoderCalSup15por15 As Double = 0.0F
-        Dim PoderCalInf15por15 As Double = 0.0F
-        Dim Zsup15 As Double = 0.0F
-        Dim PMmed15por15 As Double = 0.0F
+        Dim Z_0 As Double = 0.0F
+        Dim Z_15 As Double = 0.0F
+        Dim SumaMoles_15 As Double = 0.0F
+        Dim Z_20 As Double = 0.0F
         Dim PMmed As Double = 0.0F
         Dim densrel As Double = 0.0F
         Dim densrel15 As Double = 0.0F
         Dim densrel20 As Double = 0.0F
-        Dim densreal As Double = 0.0F
-        Dim densreal15 As Double = 0.0F
-        Dim densreal20 As Double = 0.0F
+        Dim VolMolar_0 As Double = 0.0F
+        Dim VolMolar_15 As Double = 0.0F
+        Dim VolMolar_20 As Double = 0.0F
 
         ' Count - 1 together with the loop bound l - 1 means the last grid row is never read.
         Dim l As Integer = DataGridView1.Rows.Count - 1
@@ -451,10 +451,10 @@ Partial Public Class Form1
         Dim numero As Integer
         For numero = 0 To l - 1
             If Not V_componentes(numero) = 0 Then
-                ZctSup += (V_componentes(numero) / valores(numero, 11))
+                SumaMoles_0 += (V_componentes(numero) / valores(numero, 11))
             End If
             If Not V_componentes(numero) = 0 Then
-                Zsup15 += (V_componentes(numero) / valores(numero, 12))
+                SumaMoles_15 += (V_componentes(numero) / valores(numero, 12))
             End If
         Next
 
@@ -473,16 +473,16 @@ Partial Public Class Form1
                 ' over-100 values raise the message once per offending row and are left out, while
                 ' the rest are still summed.
                 If V_componentes(j) > 0 And molar(j) <= 100 Then
-                    nind += molar(j)
-                    PoderCalSup00 += (((molar(j)) * valores(j, 2)) / 100.0F)
-                    PoderCalSup += (((molar(j)) * valores(j, 1)) / 100.0F)
-                    PoderCalInf += (((molar(j)) * valores(j, 3)) / 100.0F)
-                    PoderCalSup15 += (((molar(j)) * valores(j, 9)) / 100.0F)
-                    PoderCalInf15 += (((molar(j)) * valores(j, 8)) / 100.0F)
-                    PoderCalSup0 += (((molar(j)) * valores(j, 10)) / 100.0F)
-                    PoderCalSup15por15 += (((molar(j)) * valores(j, 4)))
-                    PoderCalInf15por15 += (((molar(j)) * valores(j, 5)))
-                    PMmed15por15 += (((molar(j) * valores(j, 6))))
+                    molarMixture += molar(j)
+                    sumPCS_0_0 += (((molar(j)) * valores(j, 2)) / 100.0F)
+                    sumPCS_15_15 += (((molar(j)) * valores(j, 1)) / 100.0F)
+                    sumPCS_15_0 += (((molar(j)) * valores(j, 3)) / 100.0F)
+                    sumPCI_0_0 += (((molar(j)) * valores(j, 9)) / 100.0F)
+                    sumPCI_15_15 += (((molar(j)) * valores(j, 8)) / 100.0F)
+                    sumPCI_15_0 += (((molar(j)) * valores(j, 10)) / 100.0F)
+                    Z_0 += (((molar(j)) * valores(j, 4)))
+                    Z_15 += (((molar(j)) * valores(j, 5)))
+                    Z_20 += (((molar(j) * valores(j, 6))))
                     PMmed += (((molar(j)) * valores(j, 7) / 100.0F))
 
                 ElseIf Not V_componentes(j) = 0 Then
@@ -492,21 +492,21 @@ Partial Public Class Form1
         Next
 
         ' Each of these three sums becomes a compressibility factor Z = 1 - (Σ x·b / 100)², with x
-        ' in percent. A sum of 5 gives 1 - 0.05² = 0.9975. From here on PoderCalSup15por15,
-        ' PoderCalInf15por15 and PMmed15por15 hold Z at the temperatures shown in z0, z15 and z20.
-        PoderCalSup15por15 = (1 - ((PoderCalSup15por15 / 100.0F) ^ 2))
-        PoderCalInf15por15 = (1 - ((PoderCalInf15por15 / 100.0F) ^ 2))
-        PMmed15por15 = (1 - ((PMmed15por15 / 100.0F) ^ 2))
+        ' in percent. A sum of 5 gives 1 - 0.05² = 0.9975. From here on Z_0, Z_15 and Z_20 hold Z
+        ' at the temperatures shown in z0, z15 and z20.
+        Z_0 = (1 - ((Z_0 / 100.0F) ^ 2))
+        Z_15 = (1 - ((Z_15 / 100.0F) ^ 2))
+        Z_20 = (1 - ((Z_20 / 100.0F) ^ 2))
 
-        z0.Text = Math.Round(PoderCalSup15por15, 4)
-        z15.Text = Math.Round(PoderCalInf15por15, 4)
-        z20.Text = Math.Round(PMmed15por15, 4)
+        z0.Text = Math.Round(Z_0, 4)
+        z15.Text = Math.Round(Z_15, 4)
+        z20.Text = Math.Round(Z_20, 4)
 
         ' Relative density is PMmed times a per-temperature constant, over 28.9626 times the gas
         ' Z. Each result must pair its constant with the Z for the same temperature.
-        densrel = ((PMmed * 0.99941) / (28.9626 * (PoderCalSup15por15)))
-        densrel15 = (((PMmed * 0.99958)) / (28.9626 * (PoderCalInf15por15)))
-        densrel20 = (((PMmed * 0.99963)) / (28.9626 * (PMmed15por15)))
+        densrel = ((PMmed * 0.99941) / (28.9626 * (Z_0)))
+        densrel15 = (((PMmed * 0.99958)) / (28.9626 * (Z_15)))
+        densrel20 = (((PMmed * 0.99963)) / (28.9626 * (Z_20)))
         densidadrelativa_0.Text = Math.Round(densrel, 4)
         densidadrelativa_15.Text = Math.Round(densrel15, 4)
         densidadrelativa_20.Text = Math.Round(densrel20, 4)
@@ -514,22 +514,22 @@ Partial Public Class Form1
         ' Real molar volume Z·R·T/p, with R = 8.31451 and p = 101325 Pa, is scaled by 1000 so that
         ' PMmed divided by it gives kg/m3. With Z = 1 at 273.15 K it is 22.414, so a PMmed of
         ' 16.043 shows about 0.7158.
-        densreal = (((1000 * (PoderCalSup15por15)) * 8.31451 * 273.15) / 101325)
-        densreal15 = (((1000 * (PoderCalInf15por15)) * 8.31451 * 288.15) / 101325)
-        densreal20 = (((1000 * (PMmed15por15)) * 8.31451 * 293.15) / 101325)
-        densidadreal_0.Text = Math.Round((PMmed / densreal), 4)
-        densidadreal_15.Text = Math.Round((PMmed / densreal15), 4)
-        densidadreal_20.Text = Math.Round((PMmed / densreal20), 4)
+        VolMolar_0 = (((1000 * (Z_0)) * 8.31451 * 273.15) / 101325)
+        VolMolar_15 = (((1000 * (Z_15)) * 8.31451 * 288.15) / 101325)
+        VolMolar_20 = (((1000 * (Z_20)) * 8.31451 * 293.15) / 101325)
+        densidadreal_0.Text = Math.Round((PMmed / VolMolar_0), 4)
+        densidadreal_15.Text = Math.Round((PMmed / VolMolar_15), 4)
+        densidadreal_20.Text = Math.Round((PMmed / VolMolar_20), 4)
 
         ' The ideal calorific sums are divided by Z at the metering temperature, the second number
         ' in each name. So _0_0 and _15_0 use Z at 0 and _15_15 uses Z at 15. Keep this pairing if
         ' the accumulation loop changes.
-        PCS_0_0 = PoderCalSup00 / PoderCalSup15por15
-        PCS_15_15 = PoderCalSup / PoderCalInf15por15
-        PCS_15_0 = PoderCalInf / PoderCalSup15por15
-        PCI_0_0 = PoderCalSup15 / PoderCalSup15por15
-        PCI_15_15 = PoderCalInf15 / PoderCalInf15por15
-        PCI_15_0 = PoderCalSup0 / PoderCalSup15por15
+        PCS_0_0 = sumPCS_0_0 / Z_0
+        PCS_15_15 = sumPCS_15_15 / Z_15
+        PCS_15_0 = sumPCS_15_0 / Z_0
+        PCI_0_0 = sumPCI_0_0 / Z_0
+        PCI_15_15 = sumPCI_15_15 / Z_15
+        PCI_15_0 = sumPCI_15_0 / Z_0
 
         PoderCalSup_0_0_a.Text = Math.Round(PCS_0_0, 3)
         ' 0.23884589662749595 is 1/4.1868 and 0.2777… is 1/3.6; they turn the a value into the b
