@@ -156,12 +156,10 @@ Partial Public Class Form1
 
 
     Sub calculoporcentajes()
-        Dim z, suma As Double, rows As Integer
-        Dim x, resul As Integer
+        Dim suma As Double, rows As Integer
+        Dim resul As Integer
         suma = 0
-        z = 0
         rows = DataGridView1.Rows.Count
-        suma = 0
 
 
         For resul = 1 To rows

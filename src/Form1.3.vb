@@ -466,7 +466,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles suma.TextChanged
+    Private Sub suma_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles suma.TextChanged
 
     End Sub
 
@@ -485,7 +485,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim VolMolar_0, VolMolar_15, VolMolar_20 As Double
-        Dim Coefs(100), contenido() As Double
+        Dim Coefs(100) As Double
         Dim PCS_0_0, PCS_15_15, PCS_15_0 As Double
         Dim sumPCS_0_0, sumPCS_15_15, sumPCS_15_0, sumB_15 As Double
         Dim molarMixture As Double = 0
@@ -495,8 +495,6 @@ Partial Public Class Form1
         Dim Z_0, Z_15, Z_20 As Double
         Dim EspecificGravity_0, EspecificGravity_15, EspecificGravity_20, SumaMoles_0, SumaMoles_15 As Double
         Dim filas, i As Integer
-
-        ReDim contenido(100)
 
         'variables iniciados en 0
         sumPCS_0_0 = 0

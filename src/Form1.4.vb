@@ -211,7 +211,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Label125_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PoderCalSup_15_0_d.Click
+    Private Sub PoderCalSup_15_0_d_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PoderCalSup_15_0_d.Click
 
     End Sub
 
@@ -407,7 +407,6 @@ Partial Public Class Form1
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         Dim V_componentes(100) As Double
-        Dim V_compmol(100) As Double
         Dim molarMixture As Double = 0.0F
         Dim sumPCS_0_0 As Double = 0.0F
         Dim SumaMoles_0 As Double = 0.0F
@@ -587,13 +586,11 @@ Partial Public Class Form1
 
     Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim l As Integer = DataGridView1.Rows.Count
-        Dim c6 As String
         Dim c6numero As Double
         Dim entrada As String = InputBox("Introduzca el valor de C6+")
         ' Non-numeric input becomes 0, and a value of 0 or less leaves the grid unchanged.
         If Not IsNumeric(entrada) Then entrada = "0"
-        c6 = CDbl(entrada)
-        c6numero = CDbl(c6)
+        c6numero = CDbl(entrada)
         If c6numero > 0 Then
             Dim j As Integer
             For j = 0 To l - 1
@@ -627,13 +624,11 @@ Partial Public Class Form1
 
     Private Sub Button2_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim l As Integer = DataGridView1.Rows.Count
-        Dim c6 As String
         Dim c6numero As Double
         Dim entrada As String = InputBox("Introduzca el valor de C6+")
         ' Non-numeric input becomes 0, and a value of 0 or less leaves the grid unchanged.
         If Not IsNumeric(entrada) Then entrada = "0"
-        c6 = CDbl(entrada)
-        c6numero = CDbl(c6)
+        c6numero = CDbl(entrada)
         If c6numero > 0 Then
             Dim j As Integer
             For j = 0 To l - 1
