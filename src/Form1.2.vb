@@ -84,11 +84,11 @@ Partial Public Class Form1
         Dim i As Integer
         Dim Col3, Col4 As Double
         Select Case ComboBox2.SelectedIndex
-            Case 0 '% en volumen
-                'valores de la columna 4 si solo hay % en volumen
+            Case 0 '% en moles
+                'valores de la columna 4 si solo hay % en moles
                 For i = 0 To filas - 1
                     If DataGridView1.Rows(i).Cells(2).Value <> Nothing Then
-                        ' Volume percentages are taken as the result unchanged, with no
+                        ' Mole percentages are taken as the result unchanged, with no
                         ' normalisation.
                         DataGridView1.Rows(i).Cells(4).Value = DataGridView1.Rows(i).Cells(2).Value
                     End If
@@ -120,7 +120,7 @@ Partial Public Class Form1
                     End If
                 Next i
 
-            Case 2 ' % en moles
+            Case 2 ' % en volumen
 
                 For i = 0 To filas - 1
                     Col3 = DataGridView1.Rows(i).Cells(2).Value
